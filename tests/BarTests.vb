@@ -82,6 +82,9 @@ Public Class BarTests
                    Assert.False(bar.Context1.Visible)
 
                    UI.Mouse(bar.lbl25Cover, "OnMouseDown", 305, 460)
+                   UI.Mouse(bar.lbl25Cover, "OnMouseUp", 305, 469)
+                   Assert.False(bar.Context1.Visible)
+                   UI.Mouse(bar.lbl25Cover, "OnMouseDown", 305, 460)
                    UI.Mouse(bar.lbl25Cover, "OnMouseUp", 313, 468)
                    Assert.True(bar.Context1.Visible)
                    Assert.Equal(New Point(300 + 24 + 8, 412), bar.Context1.Location)
