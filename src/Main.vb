@@ -418,9 +418,9 @@ Public Class Main
 
     Private Sub SendEscapeKeyToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs)
         On Error Resume Next
-        SendKeys.Send(27)
+        SendKeys.Send("{ESC}")
         Application.DoEvents()
-        SendKeys.Send(27)
+        SendKeys.Send("{ESC}")
     End Sub
 
     Public Sub playclick()

@@ -95,4 +95,22 @@ Public Class MenuTests
                End Sub)
     End Sub
 
+    <Fact>
+    Public Sub SendEscapeKeyTypesNoDigits()
+        UI.Run(Sub()
+                   Using f As New Form, box As New TextBox
+                       f.Controls.Add(box)
+                       f.Show()
+                       UI.Activate(f)
+                       box.Focus()
+                       Dim bar = UI.Forms().Main
+                       bar.GetType().GetMethod("SendEscapeKeyToolStripMenuItem_Click", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(bar, {Nothing, EventArgs.Empty})
+                       Application.DoEvents()
+                       ' Mono's X11 keyboard types other characters for an Escape from SendKeys, so
+                       ' only the digits of the key's number can be looked for.
+                       Assert.DoesNotContain("27", box.Text)
+                   End Using
+               End Sub)
+    End Sub
+
 End Class

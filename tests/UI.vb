@@ -78,6 +78,20 @@ Public Module UI
         Assert.Contains(text, said)
     End Sub
 
+    Private Declare Function XOpenDisplay Lib "libX11.so.6" (name As IntPtr) As IntPtr
+    Private Declare Function XDefaultRootWindow Lib "libX11.so.6" (display As IntPtr) As IntPtr
+    Private Declare Ansi Function XInternAtom Lib "libX11.so.6" (display As IntPtr, name As String, onlyIfExists As Boolean) As IntPtr
+    Private Declare Function XChangeProperty Lib "libX11.so.6" (display As IntPtr, window As IntPtr, prop As IntPtr, type As IntPtr, format As Integer, mode As Integer, ByRef data As IntPtr, count As Integer) As Integer
+    Private Declare Function XCloseDisplay Lib "libX11.so.6" (display As IntPtr) As Integer
+
+    ''' <summary>Marks a window active, as a window manager would; Xvfb runs none.</summary>
+    Public Sub Activate(window As Form)
+        Dim display = XOpenDisplay(IntPtr.Zero)
+        XChangeProperty(display, XDefaultRootWindow(display), XInternAtom(display, "_NET_ACTIVE_WINDOW", False), New IntPtr(33), 32, 0, window.Handle, 1)
+        XCloseDisplay(display)
+        Application.DoEvents()
+    End Sub
+
     Friend Function Forms() As MuteMyAds.My.MyProject.MyForms
         Return MuteMyAds.My.MyProject.Forms
     End Function
