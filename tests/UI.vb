@@ -17,6 +17,9 @@ Public Module UI
         File.WriteAllText(Path.Combine(bin, "espeak-ng"), "#!/bin/sh" & vbLf & "cat >> '" & spokenFile & "'" & vbLf)
         Process.Start("chmod", "+x " & Path.Combine(bin, "espeak-ng")).WaitForExit()
         Environment.SetEnvironmentVariable("PATH", bin & ":" & Environment.GetEnvironmentVariable("PATH"))
+        ' Mono's X11 input method support crashes now and then on the keys SendKeys sends; keys are
+        ' read without it.
+        Environment.SetEnvironmentVariable("MONO_WINFORMS_XIM_STYLE", "disabled")
         Dim t As New Thread(Sub()
                                 For Each a In work.GetConsumingEnumerable()
                                     a()
