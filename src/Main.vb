@@ -11,7 +11,7 @@ Public Class Main
     Private Const APPCOMMAND_VOLUME_MUTE As Integer = &H80000
     Private Const APPCOMMAND_VOLUME_UP As Integer = &HA0000
     Private Const APPCOMMAND_VOLUME_DOWN As Integer = &H90000
-    Private Const WM_APPCOMMAND As Integer = &H319S
+    Private Const WM_APPCOMMAND As Integer = &H319
 
     ''' <summary>
     ''' taskbarHeight is the screen height minus the working area height, read once when the form is
@@ -143,7 +143,7 @@ Public Class Main
             Exit Sub
         End If
 
-        Context1.Show((Me.Left + Me.Width + 8), (Me.Top - 0))
+        Context1.Show(Me.Left + Me.Width + 8, Me.Top)
 
     End Sub
 
@@ -238,7 +238,7 @@ Public Class Main
     End Sub
 
     Private Sub Context1Show()
-        Context1.Show((Me.Left + Me.Width + 8), (Me.Top - 0))
+        Context1.Show(Me.Left + Me.Width + 8, Me.Top)
     End Sub
 
     Public Sub GoogleOpen()
@@ -258,7 +258,7 @@ Public Class Main
     End Sub
 
     Public Sub ShowLeft()
-        Me.Left = (-60)
+        Me.Left = -60
         Application.DoEvents()
         Show()
         Application.DoEvents()
