@@ -276,10 +276,10 @@ Public Class Main
     ''' Cancels anything still being spoken so a new message replaces the old one instead of
     ''' queueing behind it.
     ''' </summary>
-    Public Sub speak(xxx)
+    Public Sub speak(textToSpeak)
         On Error Resume Next
         synth.SpeakAsyncCancelAll()
-        synth.SpeakAsync(LCase(xxx))
+        synth.SpeakAsync(LCase(textToSpeak))
     End Sub
 
     Public Sub StopSpeaking()
@@ -482,15 +482,15 @@ Public Class Main
     ''' MyText is ByRef, so the file text lands in the caller's variable. On any read error it keeps
     ''' its old value.
     ''' </summary>
-    Public Sub ReadMe(xxx, ByRef MyText)
+    Public Sub ReadMe(fileName, ByRef MyText)
         On Error Resume Next
-        MyText = My.Computer.FileSystem.ReadAllText(ApplicationData & "\MuteMyAds\" & xxx)
+        MyText = My.Computer.FileSystem.ReadAllText(ApplicationData & "\MuteMyAds\" & fileName)
     End Sub
 
-    Public Sub WriteMe(xxx, MyText)
+    Public Sub WriteMe(fileName, MyText)
         On Error Resume Next
         ' False overwrites an existing file instead of appending to it.
-        My.Computer.FileSystem.WriteAllText(ApplicationData & "\MuteMyAds\" & xxx, MyText, False)
+        My.Computer.FileSystem.WriteAllText(ApplicationData & "\MuteMyAds\" & fileName, MyText, False)
     End Sub
 
     Private Sub ToolStripMenuItem1_Click_1(sender As System.Object, e As System.EventArgs) Handles ExitMMAprogram.Click
