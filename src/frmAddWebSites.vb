@@ -78,15 +78,15 @@ Public Class frmAddWebSites
         TextBox3.ForeColor = Color.DarkGray
         If Main.SaveNews1 <> "" Then
             TextBox1.ForeColor = Color.Black
-            TextBox1.Text = CStr(Main.SaveNews1)
+            TextBox1.Text = Main.SaveNews1
         End If
         If Main.SaveNews2 <> "" Then
             TextBox2.ForeColor = Color.Black
-            TextBox2.Text = CStr(Main.SaveNews2)
+            TextBox2.Text = Main.SaveNews2
         End If
         If Main.SaveNews3 <> "" Then
             TextBox3.ForeColor = Color.Black
-            TextBox3.Text = CStr(Main.SaveNews3)
+            TextBox3.Text = Main.SaveNews3
         End If
         ' Clears the selection so the example text is not highlighted when the form opens.
         TextBox1.Select(0, 0)
