@@ -134,8 +134,7 @@ Public Class frmIntro
         Main.ShowLeft()
         Main.unmute()
 
-        ' ChrW(34) is the double quote character.
-        frmText.lblText.Text = "The 3 color vertical bar is now showing to the VERY FAR LEFT of your screen. Do you see it? To " + ChrW(34) + "mute" + ChrW(34) + " sound, click or tap the RED bar, to " + ChrW(34) + "unmute" + ChrW(34) + " sound, click or tap the UPPER darker gray bar, and you can then adjust the volume quickly. Tap the MIDDLE lighter gray bar for additional context."
+        frmText.lblText.Text = "The 3 color vertical bar is now showing to the VERY FAR LEFT of your screen. Do you see it? To ""mute"" sound, click or tap the RED bar, to ""unmute"" sound, click or tap the UPPER darker gray bar, and you can then adjust the volume quickly. Tap the MIDDLE lighter gray bar for additional context."
         Main.speak(frmText.lblText.Text)
         frmText.Left = Me.Left
         ' Places the text window above this one with an 8 pixel gap. Example: Top 200 and Height
@@ -164,7 +163,7 @@ Public Class frmIntro
     End Sub
 
     Private Sub SpeakNotification()
-        frmText.lblText.Text = "The " + ChrW(34) + "Mute My Ads" + ChrW(34) + " speaker icon is located in the notification area at the lower bottom right of your screen. Do you see it? You may have to first click on the small arrow poining up in the notification area to find the " + ChrW(34) + "Mute My Ads" + ChrW(34) + " speaker icon. You can click on the speaker icon at any time to show the 3 color bar at the VERY FAR LEFT of your screen. Try it now."
+        frmText.lblText.Text = "The ""Mute My Ads"" speaker icon is located in the notification area at the lower bottom right of your screen. Do you see it? You may have to first click on the small arrow poining up in the notification area to find the ""Mute My Ads"" speaker icon. You can click on the speaker icon at any time to show the 3 color bar at the VERY FAR LEFT of your screen. Try it now."
 
         Main.speak(frmText.lblText.Text)
         frmText.Left = Me.Left
