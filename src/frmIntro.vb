@@ -112,7 +112,7 @@ Public Class frmIntro
     End Sub
 
 
-    Private Sub lblWords_Click(sender As Object, e As EventArgs) Handles lblWorks.Click
+    Private Sub lblWorks_Click(sender As Object, e As EventArgs) Handles lblWorks.Click
         Main.speak(lblWorks.Text)
     End Sub
 
