@@ -408,6 +408,7 @@ Public Class Main
 
     Public Sub ExitProgram()
         synth.Dispose()
+        NotifyIcon1.Dispose()
         frmOptimizeForTouchscreen.Close()
         frmAddWebSites.Close()
         frmMute.Close()

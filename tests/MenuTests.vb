@@ -90,8 +90,11 @@ Public Class MenuTests
                    f.frmAddWebSites.Show()
                    f.Main.ShowLeft()
                    Dim windows As Form() = {f.frmOptimizeForTouchscreen, f.frmAddWebSites, f.frmMute, f.frmText, f.frmIntro, f.Main}
+                   Dim trayReleased = False
+                   AddHandler f.Main.NotifyIcon1.Disposed, Sub() trayReleased = True
                    f.Main.ExitMMAprogram.PerformClick()
                    Assert.All(windows, Sub(w) Assert.True(w.IsDisposed, w.Name))
+                   Assert.True(trayReleased, "tray icon")
                End Sub)
     End Sub
 
